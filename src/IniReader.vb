@@ -65,6 +65,10 @@ Namespace workIni
             End If
         End Sub
 
+        Public Function GetSectionNames() As String()
+            Return Načíst().Where(Function(r) r.Trim().StartsWith("[")).Select(Function(r) r.Trim().Trim("["c, "]"c)).ToArray()
+        End Function
+
         Private Function Načíst() As List(Of String)
             If Not File.Exists(soubor) Then Return New List(Of String)
             Return New List(Of String)(File.ReadAllLines(soubor))
