@@ -235,7 +235,7 @@ Partial Public Class form2
         If KryptonMessageBox.Show("Opravdu chcete odstranit zvolenou poznámku?", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
             Try
                 ' The single note goes to the Recycle Bin, unlike a deleted section.
-                My.Computer.FileSystem.DeleteFile(apppath & My.User.Name & "\" & cbSkupina.Text & "\" & cbPoznámka.Text, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.SendToRecycleBin)
+                FileIO.FileSystem.DeleteFile(apppath & My.User.Name & "\" & cbSkupina.Text & "\" & cbPoznámka.Text, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.SendToRecycleBin)
                 KryptonMessageBox.Show("Hotovo", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
                 'reset zobrazení
                 sestavení()

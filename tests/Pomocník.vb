@@ -1,0 +1,97 @@
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' Runs every test on one thread with a message loop, as the program's own windows run, and
+''' answers the message boxes that the program shows.
+''' </summary>
+Module Pomocník
+
+    Private ovladač As Control
+
+    ''' <summary>The program's folder and the user's notes folder in it.</summary>
+    Public Složka, Uživatel As String
+
+    Sub NaVlákněOken(ByVal akce As Action)
+        If ovladač Is Nothing Then
+            Dim připraven As New ManualResetEvent(False)
+            Dim vlákno As New Thread(Sub()
+                                         ovladač = New Control
+                                         ovladač.CreateControl()
+                                         připraven.Set()
+                                         Application.Run()
+                                     End Sub)
+            vlákno.SetApartmentState(ApartmentState.STA)
+            vlákno.IsBackground = True
+            vlákno.Start()
+            připraven.WaitOne()
+        End If
+        Dim chyba As Exception = Nothing
+        ovladač.Invoke(Sub()
+                           Try
+                               akce()
+                           Catch ex As Exception
+                               chyba = ex
+                           End Try
+                       End Sub)
+        If chyba IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(chyba).Throw()
+    End Sub
+
+    ''' <summary>
+    ''' A clean data folder beside the program, the given set.ini lines, and a fresh main window,
+    ''' started with the given argument.
+    ''' </summary>
+    Function Spustit(ByVal argument As String, ByVal ParamArray nastavení As String()) As Form1
+        App.Forms.Form1 = Nothing
+        Dim okno As Form1 = App.Forms.Form1
+        Složka = okno.apppath.Replace("\", "/")
+        Uživatel = Složka & App.User.Name.Replace("\", "/") & "/"
+        For Each adresář As String In {Složka & App.User.Name.Split("\"c)(0), Složka & "Backup"}
+            If Directory.Exists(adresář) Then Directory.Delete(adresář, True)
+        Next
+        File.Delete(Složka & "styles.ini")
+        File.WriteAllLines(Složka & "set.ini", nastavení)
+        Directory.CreateDirectory(Uživatel & "Práce")
+        File.WriteAllText(Uživatel & "Práce/Nákup.rtf", "{\rtf1\ansi Mleko a chleba, mleko\par}")
+        GetType(ApplicationServices.ConsoleApplicationBase).GetProperty("InternalCommandLine", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(App.Application, New ObjectModel.ReadOnlyCollection(Of String)(If(argument = "", {}, {argument})))
+        okno.Show()
+        Application.DoEvents()
+        Return okno
+    End Function
+
+    ''' <summary>
+    ''' Runs akce while a timer answers each message box with the button odpověď (or OK) and
+    ''' hands an options window that opens to práce, then closes it. Returns the messages shown.
+    ''' </summary>
+    Function Zprávy(ByVal odpověď As String, ByVal akce As Action, Optional ByVal práce As Action(Of form2) = Nothing) As List(Of String)
+        Dim texty As New List(Of String)
+        Dim chyba As Exception = Nothing
+        Dim hotovo As Boolean = False
+        Dim hodiny As New Windows.Forms.Timer With {.Interval = 50}
+        AddHandler hodiny.Tick, Sub()
+                                    For Each okno As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                        If okno.GetType().Name = "MessageBoxForm" Then
+                                            texty.Add(CStr(okno.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(okno)))
+                                            okno.Controls.OfType(Of Button).First(Function(b) b.Text = odpověď Or b.Text = "OK").PerformClick()
+                                        ElseIf TypeOf okno Is form2 AndAlso okno.Visible AndAlso Not hotovo Then
+                                            hotovo = True
+                                            Try
+                                                If práce IsNot Nothing Then práce(CType(okno, form2))
+                                            Catch ex As Exception
+                                                chyba = ex
+                                            End Try
+                                            okno.Close()
+                                        End If
+                                    Next
+                                End Sub
+        hodiny.Start()
+        Try
+            akce()
+        Finally
+            hodiny.Stop()
+        End Try
+        If chyba IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(chyba).Throw()
+        Return texty
+    End Function
+
+End Module
