@@ -1,6 +1,9 @@
 Imports System.Reflection
 Imports System.Threading
 
+' The tests share one window thread, so they run one after another.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Runs every test on one thread with a message loop, as the program's own windows run, and
 ''' answers the message boxes that the program shows.
@@ -38,8 +41,9 @@ Module Pomocník
     End Sub
 
     ''' <summary>
-    ''' A clean data folder beside the program, the given set.ini lines, and a fresh main window,
-    ''' started with the given argument.
+    ''' A clean data folder beside the program with the note Práce\Nákup.rtf, the given set.ini
+    ''' lines, and a fresh main window started with the given argument (an .rtf one is taken
+    ''' within the user's folder).
     ''' </summary>
     Function Spustit(ByVal argument As String, ByVal ParamArray nastavení As String()) As Form1
         App.Forms.Form1 = Nothing
@@ -53,10 +57,23 @@ Module Pomocník
         File.WriteAllLines(Složka & "set.ini", nastavení)
         Directory.CreateDirectory(Uživatel & "Práce")
         File.WriteAllText(Uživatel & "Práce/Nákup.rtf", "{\rtf1\ansi Mleko a chleba, mleko\par}")
+        If argument.EndsWith(".rtf") Then argument = Uživatel & argument
         GetType(ApplicationServices.ConsoleApplicationBase).GetProperty("InternalCommandLine", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(App.Application, New ObjectModel.ReadOnlyCollection(Of String)(If(argument = "", {}, {argument})))
         okno.Show()
         Application.DoEvents()
         Return okno
+    End Function
+
+    Sub Čekat(ByVal podmínka As Func(Of Boolean))
+        Dim konec As Date = Now.AddSeconds(15)
+        While Not podmínka() AndAlso Now < konec
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
+    Function Zálohy() As String()
+        Return If(Directory.Exists(Složka & "Backup/" & App.User.Name.Replace("\", "/")), Directory.GetFiles(Složka & "Backup/" & App.User.Name.Replace("\", "/")), {})
     End Function
 
     ''' <summary>
@@ -67,13 +84,14 @@ Module Pomocník
         Dim texty As New List(Of String)
         Dim chyba As Exception = Nothing
         Dim hotovo As Boolean = False
+        Dim zodpovězené As New HashSet(Of Form)
         Dim hodiny As New Windows.Forms.Timer With {.Interval = 50}
         AddHandler hodiny.Tick, Sub()
-                                    For Each okno As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                        If okno.GetType().Name = "MessageBoxForm" Then
+                                    For Each okno As Form In Application.OpenForms.Cast(Of Form).Where(Function(o) o.Visible).ToList()
+                                        If okno.GetType().Name = "MessageBoxForm" AndAlso zodpovězené.Add(okno) Then
                                             texty.Add(CStr(okno.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(okno)))
                                             okno.Controls.OfType(Of Button).First(Function(b) b.Text = odpověď Or b.Text = "OK").PerformClick()
-                                        ElseIf TypeOf okno Is form2 AndAlso okno.Visible AndAlso Not hotovo Then
+                                        ElseIf TypeOf okno Is form2 AndAlso Not hotovo Then
                                             hotovo = True
                                             Try
                                                 If práce IsNot Nothing Then práce(CType(okno, form2))
@@ -88,7 +106,7 @@ Module Pomocník
         Try
             akce()
         Finally
-            hodiny.Stop()
+            hodiny.Dispose()
         End Try
         If chyba IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(chyba).Throw()
         Return texty
