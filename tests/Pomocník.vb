@@ -91,7 +91,7 @@ Module Pomocník
                                         If okno.GetType().Name = "MessageBoxForm" AndAlso zodpovězené.Add(okno) Then
                                             texty.Add(CStr(okno.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(okno)))
                                             okno.Controls.OfType(Of Button).First(Function(b) b.Text = odpověď Or b.Text = "OK").PerformClick()
-                                        ElseIf TypeOf okno Is form2 AndAlso Not hotovo Then
+                                        ElseIf práce IsNot Nothing AndAlso TypeOf okno Is form2 AndAlso Not hotovo Then
                                             hotovo = True
                                             Try
                                                 If práce IsNot Nothing Then práce(CType(okno, form2))
