@@ -76,10 +76,7 @@ Partial Public Class Form1
         ' The options window lists these folders and fails without them.
         My.Computer.FileSystem.CreateDirectory(apppath & My.User.Name)
         My.Computer.FileSystem.CreateDirectory(apppath & "Backup\" & My.User.Name)
-        For Each složka As String In My.Computer.FileSystem.GetDirectories(apppath & My.User.Name)
-            cbSkupina.Items.Add(My.Computer.FileSystem.GetDirectoryInfo(složka).Name)
-            cbSlupina.Items.Add(My.Computer.FileSystem.GetDirectoryInfo(složka).Name)
-        Next
+        NačístSkupiny()
         Opacity = ini.ReadInteger("General", "Opac", 100) / 100
         TopMost = ini.ReadBoolean("General", "OnTop", False)
         For Each barva As Color In barvy
@@ -108,14 +105,25 @@ Partial Public Class Form1
         End If
     End Sub
 
+    Sub NačístSkupiny()
+        cbSkupina.Items.Clear()
+        cbSlupina.Items.Clear()
+        For Each složka As String In My.Computer.FileSystem.GetDirectories(apppath & My.User.Name)
+            cbSkupina.Items.Add(My.Computer.FileSystem.GetDirectoryInfo(složka).Name)
+            cbSlupina.Items.Add(My.Computer.FileSystem.GetDirectoryInfo(složka).Name)
+        Next
+    End Sub
+
     ''' <summary>
-    ''' Opens the options window; its Load reads InternCommand to open a slot or to back up.
+    ''' Opens the options window; its Load reads InternCommand to open a slot or to back up. The
+    ''' groups are listed again, as the note manager may have changed them.
     ''' </summary>
     Sub OtevřítMožnosti(ByVal příkaz As String)
         InternCommand = příkaz
         form2.ShowDialog()
         form2.Dispose()
         InternCommand = ""
+        NačístSkupiny()
     End Sub
 
     ''' <summary>

@@ -298,7 +298,12 @@ Partial Public Class Form1
     End Sub
 
     Private Sub KryptonButton23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton23.Click
-        If PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then PrintDocument1.Print()
+        If PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            ' A print preview may leave its own controller on the document (Mono does), so the
+            ' pages would go to the preview again instead of the printer.
+            PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
+            PrintDocument1.Print()
+        End If
     End Sub
 
     Private Sub PrintDocument1_BeginPrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocument1.BeginPrint
