@@ -11,6 +11,7 @@ Imports System.Threading
 Module Pomocník
 
     Private ovladač As Control
+    Private chybaOken As Exception
 
     ''' <summary>The program's folder and the user's notes folder in it.</summary>
     Public Složka, Uživatel As String
@@ -19,8 +20,12 @@ Module Pomocník
         If ovladač Is Nothing Then
             Dim připraven As New ManualResetEvent(False)
             Dim vlákno As New Thread(Sub()
-                                         ovladač = New Control
-                                         ovladač.CreateControl()
+                                         Try
+                                             ovladač = New Control
+                                             ovladač.CreateControl()
+                                         Catch ex As Exception
+                                             chybaOken = ex
+                                         End Try
                                          připraven.Set()
                                          Application.Run()
                                      End Sub)
@@ -29,6 +34,7 @@ Module Pomocník
             vlákno.Start()
             připraven.WaitOne()
         End If
+        If chybaOken IsNot Nothing Then Throw New InvalidOperationException("Windows Forms could not start", chybaOken)
         Dim chyba As Exception = Nothing
         ovladač.Invoke(Sub()
                            Try
@@ -91,16 +97,20 @@ Module Pomocník
                                         If okno.GetType().Name = "MessageBoxForm" AndAlso zodpovězené.Add(okno) Then
                                             texty.Add(CStr(okno.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(okno)))
                                             okno.Controls.OfType(Of Button).First(Function(b) b.Text = odpověď Or b.Text = "OK").PerformClick()
-                                        ElseIf práce IsNot Nothing AndAlso TypeOf okno Is form2 AndAlso Not hotovo Then
-                                            hotovo = True
-                                            Try
-                                                If práce IsNot Nothing Then práce(CType(okno, form2))
-                                            Catch ex As Exception
-                                                chyba = ex
-                                            End Try
-                                            okno.Close()
                                         End If
                                     Next
+                                    ' Mono's OpenForms may miss a form whose handle was made anew (Opacity), so
+                                    ' the options window is taken from the program's default instance.
+                                    Dim možnosti As form2 = App.Forms.m_form2
+                                    If práce IsNot Nothing AndAlso možnosti IsNot Nothing AndAlso možnosti.Visible AndAlso Not hotovo Then
+                                        hotovo = True
+                                        Try
+                                            práce(možnosti)
+                                        Catch ex As Exception
+                                            chyba = ex
+                                        End Try
+                                        možnosti.Close()
+                                    End If
                                 End Sub
         hodiny.Start()
         Try
