@@ -547,7 +547,11 @@ Partial Class Form1
         '
         'niNotify
         '
+        ' Mono's NotifyIcon(container) leaves the container out; added here, the icon leaves the tray when the form is disposed.
+        Me.components.Add(Me.niNotify)
+        Me.niNotify.Icon = Me.Icon
         Me.niNotify.Text = "Gold! MyMemory 5"
+        Me.niNotify.Visible = True
         '
         'Print dialogs
         '

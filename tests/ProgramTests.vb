@@ -126,6 +126,7 @@ Public Class ProgramTests
                          Assert.Equal(32, okno.bgSlot1.Height)
                          okno.hbtnSlot1.PerformClick()
                          Assert.Equal(200, okno.bgSlot1.Height)
+                         Assert.True(okno.niNotify.Visible AndAlso okno.niNotify.Icon IsNot Nothing)
                          okno.WindowState = FormWindowState.Minimized
                          GetType(NotifyIcon).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(okno.niNotify, {EventArgs.Empty})
                          Assert.Equal(FormWindowState.Normal, okno.WindowState)
