@@ -458,6 +458,11 @@ Namespace ComponentFactory.Krypton.Toolkit
     Public Class KryptonTrackBar
         Inherits TrackBar
 
+        Public Sub New()
+            ' Keeps the size the designer gives; TrackBar's AutoSize would widen it to 45 px.
+            AutoSize = False
+        End Sub
+
         Public Property BackStyle As PaletteBackStyle
         Public Property DrawBackground As Boolean
     End Class
