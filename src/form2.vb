@@ -119,10 +119,10 @@ Partial Public Class form2
 
     Private Sub bgbtnText_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hbtnSlot5.Click
         If hbtnSlot5.Type = PaletteButtonSpecStyle.RibbonExpand Then
-            bgSlot5.Size = bgSlot4.MaximumSize
+            bgSlot5.Size = bgSlot5.MaximumSize
             hbtnSlot5.Type = PaletteButtonSpecStyle.RibbonMinimize
         Else
-            bgSlot5.Size = bgSlot4.MinimumSize
+            bgSlot5.Size = bgSlot5.MinimumSize
             hbtnSlot5.Type = PaletteButtonSpecStyle.RibbonExpand
         End If
         AutoScrollBar()
