@@ -237,6 +237,7 @@ Partial Public Class form2
 
         ini.DeleteKey("JumpList", "Item" & 8 - KryptonTrackBar1.Value & "Sek")
         ini.DeleteKey("JumpList", "Item" & 8 - KryptonTrackBar1.Value & "Poz")
+        ini.DeleteKey("JumpList", "Item" & 8 - KryptonTrackBar1.Value & "Path")
         ' Form1.ZapisJL gets a new text after each jump-list change in the INI.
         Form1.ZapisJL.Text = Now.Millisecond()
         lblJumpNáhled.Text = "Náhled položek JumListu:"
