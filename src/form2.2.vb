@@ -35,22 +35,23 @@ Partial Public Class form2
 
             'Vytvoření záloh
 
-            Dim zipfil As ZipFile = New ZipFile()
-            Dim ZipName As String = ""
+            Using zipfil As ZipFile = New ZipFile()
+                Dim ZipName As String = ""
 
-            ' The whole user folder is zipped, so the archive holds the group folders with their
-            ' notes. The preview below relies on that group\note layout.
-            zipfil.AddDirectory(My.Application.Info.DirectoryPath & "\" & My.User.Name)
+                ' The whole user folder is zipped, so the archive holds the group folders with their
+                ' notes. The preview below relies on that group\note layout.
+                zipfil.AddDirectory(My.Application.Info.DirectoryPath & "\" & My.User.Name)
 
-            zipfil.CompressionLevel = Ionic.Zlib.CompressionLevel.BestSpeed 'pokus o zátěž (méně komprimovaný ZIP soubor rychleji protéká sítí)
-            ' Date parts are not zero-padded, so names vary in length and sort as text, not by
-            ' time. The millisecond part keeps two backups made in the same second from sharing a
-            ' name.
-            ZipName = "\" & Now.Year & "." & Now.Month & "." & Now.Day & " " & Now.Hour & "-" & Now.Minute & "-" & Now.Second & "-" & Now.Millisecond & ".zip"
-            ZipName = My.Application.Info.DirectoryPath & "\Backup\" & My.User.Name & ZipName.Replace(":", "-")
-            My.Computer.FileSystem.CreateDirectory(My.Application.Info.DirectoryPath & "\Backup\" & My.User.Name)
+                zipfil.CompressionLevel = Ionic.Zlib.CompressionLevel.BestSpeed 'pokus o zátěž (méně komprimovaný ZIP soubor rychleji protéká sítí)
+                ' Date parts are not zero-padded, so names vary in length and sort as text, not by
+                ' time. The millisecond part keeps two backups made in the same second from sharing a
+                ' name.
+                ZipName = "\" & Now.Year & "." & Now.Month & "." & Now.Day & " " & Now.Hour & "-" & Now.Minute & "-" & Now.Second & "-" & Now.Millisecond & ".zip"
+                ZipName = My.Application.Info.DirectoryPath & "\Backup\" & My.User.Name & ZipName.Replace(":", "-")
+                My.Computer.FileSystem.CreateDirectory(My.Application.Info.DirectoryPath & "\Backup\" & My.User.Name)
 
-            zipfil.Save(ZipName)
+                zipfil.Save(ZipName)
+            End Using
 
             Form1.KryptonButton5.Values.Image = My.Resources._24_antivirus_green
 
