@@ -23,7 +23,7 @@ Partial Public Class form2
         End If
     End Sub
 
-    Private Sub ButtonSpecHeaderGroup5_Click_1(sender As Object, e As EventArgs) Handles ButtonSpecHeaderGroup5.Click
+    Private Sub ButtonSpecHeaderGroup5_Click(sender As Object, e As EventArgs) Handles ButtonSpecHeaderGroup5.Click
         Cursor = Cursors.WaitCursor
         Refresh()
         Try
@@ -96,7 +96,7 @@ Partial Public Class form2
     Private Sub KryptonButton7_Click(sender As Object, e As EventArgs) Handles KryptonButton7.Click
         ' Runs the same backup routine as the header button; the handler does not use its
         ' arguments.
-        ButtonSpecHeaderGroup5_Click_1(Nothing, Nothing)
+        ButtonSpecHeaderGroup5_Click(Nothing, Nothing)
     End Sub
 
 
@@ -221,7 +221,7 @@ Partial Public Class form2
         End If
     End Sub
 
-    Private Sub KryptonComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbJumpSku.SelectedIndexChanged
+    Private Sub cbJumpSku_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbJumpSku.SelectedIndexChanged
         cbJumpPoz.Items.Clear()
         Dim poznámka As String = ""
         For i = 1 To My.Computer.FileSystem.GetFiles(apppath & "\" & My.User.Name & "\" & cbJumpSku.Text).Count
@@ -278,7 +278,7 @@ Partial Public Class form2
     End Sub
 
 
-    Private Sub KryptonGroupBox11_Panel_Paint(sender As Object, e As PaintEventArgs) Handles KryptonGroupBox11.Paint
+    Private Sub KryptonGroupBox11_Paint(sender As Object, e As PaintEventArgs) Handles KryptonGroupBox11.Paint
 
     End Sub
 

@@ -7,7 +7,7 @@ Partial Public Class form2
     ''' Collapses every slot first, so at most the one slot named by the jump-list command ends up
     ''' expanded.
     ''' </summary>
-    Private Sub ProgramForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub form2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
             'resetování zobrazení
             PozavíráníHeaderů()
             'kontrola vnitřních příkazů jumplistu
@@ -25,12 +25,12 @@ Partial Public Class form2
                 ' Exit Sub then skip the opacity, TopMost and list setup below.
                 Me.Opacity = 0
                 ' The handler is called with Nothing for sender and e, so it must not read either.
-                ButtonSpecHeaderGroup5_Click_1(Nothing, Nothing)
+                ButtonSpecHeaderGroup5_Click(Nothing, Nothing)
                 Me.Close() : Exit Sub
             ElseIf Form1.InternCommand = "BackupNowSilent" Then
                 ' Same path as BackupNow, with the window kept invisible and closed right after.
                 Me.Opacity = 0
-                ButtonSpecHeaderGroup5_Click_1(Nothing, Nothing)
+                ButtonSpecHeaderGroup5_Click(Nothing, Nothing)
                 Me.Close() : Exit Sub
             End If
             'nastavení viditelnosti formuláře
@@ -84,7 +84,7 @@ Partial Public Class form2
         End If
     End Sub
 
-    Private Sub ButtonSpecHeaderGroup1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hbtnSlot1.Click
+    Private Sub hbtnSlot1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hbtnSlot1.Click
         If hbtnSlot1.Type = PaletteButtonSpecStyle.RibbonExpand Then
             bgSlot1.Size = bgSlot1.MaximumSize
             hbtnSlot1.Type = PaletteButtonSpecStyle.RibbonMinimize
@@ -95,7 +95,7 @@ Partial Public Class form2
         AutoScrollBar()
     End Sub
 
-    Private Sub ButtonSpecHeaderGroup2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hbtnSlot2.Click
+    Private Sub hbtnSlot2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hbtnSlot2.Click
         If hbtnSlot2.Type = PaletteButtonSpecStyle.RibbonExpand Then
             bgSlot2.Size = bgSlot2.MaximumSize
             hbtnSlot2.Type = PaletteButtonSpecStyle.RibbonMinimize
@@ -106,7 +106,7 @@ Partial Public Class form2
         AutoScrollBar()
     End Sub
 
-    Private Sub ButtonSpecHeaderGroup5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hbtnSlot3.Click
+    Private Sub hbtnSlot3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hbtnSlot3.Click
         If hbtnSlot3.Type = PaletteButtonSpecStyle.RibbonExpand Then
             bgSlot3.Size = bgSlot3.MaximumSize
             hbtnSlot3.Type = PaletteButtonSpecStyle.RibbonMinimize
@@ -117,7 +117,7 @@ Partial Public Class form2
         AutoScrollBar()
     End Sub
 
-    Private Sub bgbtnText_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hbtnSlot5.Click
+    Private Sub hbtnSlot5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hbtnSlot5.Click
         If hbtnSlot5.Type = PaletteButtonSpecStyle.RibbonExpand Then
             bgSlot5.Size = bgSlot5.MaximumSize
             hbtnSlot5.Type = PaletteButtonSpecStyle.RibbonMinimize
@@ -128,7 +128,7 @@ Partial Public Class form2
         AutoScrollBar()
     End Sub
 
-    Private Sub bgbtnNastavení_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hbtnSlot4.Click
+    Private Sub hbtnSlot4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hbtnSlot4.Click
         'vyvolání sbalení/rozbalení
         If hbtnSlot4.Type = PaletteButtonSpecStyle.RibbonExpand Then
             bgSlot4.Size = bgSlot4.MaximumSize
