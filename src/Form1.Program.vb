@@ -1,5 +1,5 @@
 Imports Gold__MyMemory_5.workIni, System, System.IO, System.IO.File, Microsoft.WindowsAPICodePack.Shell, Ionic.Zip
-Imports rtbPrint.PrintTextIn2
+Imports rtbPrint.RichTextBoxPrintCtrl
 
 Partial Public Class Form1
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
