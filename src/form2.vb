@@ -154,7 +154,7 @@ Partial Public Class form2
         Dim textDir As String = ""
         ' The index is 1-based and converted to the 0-based array index below.
         For DirCount = 1 To My.Computer.FileSystem.GetDirectories(apppath & "\" & My.User.Name).Count
-            textDir = My.Computer.FileSystem.GetDirectoryInfo(My.Computer.FileSystem.GetDirectories((apppath & "\" & My.User.Name))(DirCount - 1)).Name
+            textDir = My.Computer.FileSystem.GetDirectoryInfo(My.Computer.FileSystem.GetDirectories(apppath & "\" & My.User.Name)(DirCount - 1)).Name
             'přidávání named items
             cbSkupina.Items.Add(textDir)
             cbPřesunSekce.Items.Add(textDir)
