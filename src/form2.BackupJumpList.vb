@@ -122,12 +122,11 @@ Partial Public Class form2
 
         Try
             Using zippy As ZipFile = ZipFile.Read(path)
-                Dim entry As ZipEntry
-                For Each entry In zippy
+                For Each entry As ZipEntry In zippy
                     Try
                         ' Each entry overwrites any file already at its target. A failing entry is
                         ' reported and the remaining entries are still extracted.
-                        entry.Extract(My.Application.Info.DirectoryPath & "\Backup\Temp\", ExtractExistingFileAction.OverwriteSilently)
+                        entry.Extract(ExtractPath, ExtractExistingFileAction.OverwriteSilently)
                     Catch ex As Exception
                         KryptonMessageBox.Show("Chyba: " & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End Try
@@ -186,7 +185,7 @@ Partial Public Class form2
                 ' An existing note is overwritten only after Yes. With No, nothing is copied.
                 If KryptonMessageBox.Show("Existující poznámka " & cbBackupSkPo.Text & " bude přepsána. Chcete pokračovat?", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                     Try
-                        My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\Backup\Temp\" & cbBackupSkPo.Text, My.Application.Info.DirectoryPath & "\" & My.User.Name & "\" & cbBackupSkPo.Text, True)
+                        My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\Backup\Temp\" & cbBackupSkPo.Text, target, True)
                         KryptonMessageBox.Show("Hotovo", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Catch ex As Exception
                         KryptonMessageBox.Show("Chyba: " & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -194,7 +193,7 @@ Partial Public Class form2
                 End If
             Else
                 Try
-                    My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\Backup\Temp\" & cbBackupSkPo.Text, My.Application.Info.DirectoryPath & "\" & My.User.Name & "\" & cbBackupSkPo.Text, True)
+                    My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\Backup\Temp\" & cbBackupSkPo.Text, target, True)
                     KryptonMessageBox.Show("Hotovo", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Catch ex As Exception
                     KryptonMessageBox.Show("Chyba: " & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
