@@ -222,10 +222,8 @@ Partial Public Class form2
 
     Private Sub cbJumpSku_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbJumpSku.SelectedIndexChanged
         cbJumpPoz.Items.Clear()
-        Dim poznámka As String = ""
         For i = 1 To My.Computer.FileSystem.GetFiles(apppath & "\" & My.User.Name & "\" & cbJumpSku.Text).Count
-            poznámka = My.Computer.FileSystem.GetFileInfo(My.Computer.FileSystem.GetFiles(apppath & "\" & My.User.Name & "\" & cbJumpSku.Text)(i - 1)).Name
-            cbJumpPoz.Items.Add(poznámka)
+            cbJumpPoz.Items.Add(My.Computer.FileSystem.GetFileInfo(My.Computer.FileSystem.GetFiles(apppath & "\" & My.User.Name & "\" & cbJumpSku.Text)(i - 1)).Name)
         Next
 
     End Sub

@@ -150,10 +150,9 @@ Partial Public Class form2
         cbPoznámka.Items.Clear()
         cbPřesunSekce.Items.Clear()
         cbJumpSku.Items.Clear()
-        Dim DirCount As Integer
         Dim textDir As String = ""
         ' The index is 1-based and converted to the 0-based array index below.
-        For DirCount = 1 To My.Computer.FileSystem.GetDirectories(apppath & "\" & My.User.Name).Count
+        For DirCount As Integer = 1 To My.Computer.FileSystem.GetDirectories(apppath & "\" & My.User.Name).Count
             textDir = My.Computer.FileSystem.GetDirectoryInfo(My.Computer.FileSystem.GetDirectories(apppath & "\" & My.User.Name)(DirCount - 1)).Name
             'přidávání named items
             cbSkupina.Items.Add(textDir)
@@ -181,14 +180,11 @@ Partial Public Class form2
 
     Private Sub cbSkupina_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbSkupina.SelectedIndexChanged
         cbPoznámka.Items.Clear()
-        Dim FileCount As Integer
-        Dim textFile As String = ""
-        For FileCount = 1 To My.Computer.FileSystem.GetFiles(apppath & "\" & My.User.Name & "\" & cbSkupina.Text).Count
+        For FileCount As Integer = 1 To My.Computer.FileSystem.GetFiles(apppath & "\" & My.User.Name & "\" & cbSkupina.Text).Count
             ' Only the bare file name is listed; the full path is rebuilt from the section and
             ' note names when the note is used.
-            textFile = My.Computer.FileSystem.GetFileInfo(My.Computer.FileSystem.GetFiles(apppath & "\" & My.User.Name & "\" & cbSkupina.Text)(FileCount - 1)).Name
             'přidávání named items
-            cbPoznámka.Items.Add(textFile)
+            cbPoznámka.Items.Add(My.Computer.FileSystem.GetFileInfo(My.Computer.FileSystem.GetFiles(apppath & "\" & My.User.Name & "\" & cbSkupina.Text)(FileCount - 1)).Name)
         Next
     End Sub
 
